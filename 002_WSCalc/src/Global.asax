@@ -1,0 +1,1 @@
+<%@ Application Inherits="WS_Calc.Global" %>

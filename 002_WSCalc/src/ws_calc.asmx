@@ -1,0 +1,1 @@
+<%@ WebService Class="WS_Calc.WS_Calc" %>

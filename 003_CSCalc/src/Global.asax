@@ -1,0 +1,1 @@
+<%@ Application Inherits="CS_Calc.Global" %>

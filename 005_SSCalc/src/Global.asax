@@ -1,0 +1,1 @@
+<%@ Application Inherits="SS_Calc.Global" %>
