@@ -38,7 +38,10 @@ Public Class WebCalc
         ' Both numbers go to the service as raw text without parsing, so the service decides how
         ' empty or non-numeric input is handled. The call blocks until the service answers. A
         ' fault or network error surfaces as an exception.
-        txtAns.Text = objClient.pastrAns(txtNum1.Text, txtNum2.Text, cboTerm.Value)
-        objClient.Dispose()
+        Try
+            txtAns.Text = objClient.pastrAns(txtNum1.Text, txtNum2.Text, cboTerm.Value)
+        Finally
+            objClient.Dispose()
+        End Try
     End Sub
 End Class

@@ -28,8 +28,11 @@ Public Class frmWinCalc
 
 	Private Sub cmdExec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExec.Click
         Dim wsCalc As WinCalc.localhost.WS_Calc = New WinCalc.localhost.WS_Calc()
-        ' Operands go unparsed; the service gets the raw text.
-        txtAns.Text = wsCalc.pastrAns(txtNum1.Text, txtNum2.Text, CStr(cboTerm.SelectedItem))
-        wsCalc.Dispose()
+        Try
+            ' Operands go unparsed; the service gets the raw text.
+            txtAns.Text = wsCalc.pastrAns(txtNum1.Text, txtNum2.Text, CStr(cboTerm.SelectedItem))
+        Finally
+            wsCalc.Dispose()
+        End Try
     End Sub
 End Class
