@@ -23,7 +23,6 @@ Public Class WS_Calc
 
     Private components As System.ComponentModel.IContainer
 
-    'Foundation_Web_3(2004/07/12追加)
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         'CODEGEN: This procedure is required by the Web Services Designer
         'Do not modify it using the code editor.
@@ -43,7 +42,6 @@ Public Class WS_Calc
         Dim Ans As Double
         Ans = 0
 
-        'Foundation_Web_1(2004/07/14追加)
         If Not IsNumeric(vstrNum1) Then
             vstrNum1 = "0"
         End If
